@@ -35,6 +35,7 @@ Public Class BTD
                 ' + 0*2 + 1*4 = 5.
                 Dim ss As String = (posi - i)
                 bet = num.Text(ss)
+                If bet <> "0" And bet <> "1" Then Throw New FormatException("""" & bet & """ is not a binary digit.")
 
                 listnum.Items.Add(bet)
                 listnum.SelectedIndex = listnum.SelectedIndex + 1
@@ -60,7 +61,7 @@ Public Class BTD
             listmod.Enabled = True
 
         Catch ex As Exception
-            ' A non-digit character or an Integer overflow in cnt ends up here.
+            ' A character other than 0 or 1, or an Integer overflow in cnt ends up here.
             MsgBox(ex.Message)
             listnum.Enabled = True
             list2.Enabled = True

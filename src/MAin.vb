@@ -44,7 +44,7 @@ Public Class MAin
                 listnum.Enabled = True
                 list2.Enabled = True
                 listmod.Enabled = True
-                Dim a As Long = Val(num.Text)
+                Dim a As Long = Math.Abs(Val(num.Text))
                 Dim c As Long
                 If a = 1 Or a = 0 Then
                     rsl.Text = a
@@ -63,8 +63,10 @@ Public Class MAin
                     Loop
                     rsl.Text = "1" & rsl.Text
                 End If
+                ' A negative number is converted by its magnitude and gets its sign back here.
+                If Val(num.Text) < 0 Then rsl.Text = "-" & rsl.Text
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         Else
             Try

@@ -24,6 +24,9 @@ Public Class FormsTests
 
         Convert(f, "")
         Assert.Equal("0", Find(Of TextBox)(f, "rsl").Text)
+
+        Convert(f, "-13")
+        Assert.Equal("-1101", Find(Of TextBox)(f, "rsl").Text)
     End Sub
 
     <Fact>
