@@ -33,8 +33,7 @@ Public Class BTD
             For i As Integer = 0 To posi
                 ' Reads digits from right to left so i matches each digit's power; "101" gives 1*1
                 ' + 0*2 + 1*4 = 5.
-                Dim ss As String = (posi - i)
-                bet = num.Text(ss)
+                bet = num.Text(posi - i)
                 If bet <> "0" And bet <> "1" Then Throw New FormatException("""" & bet & """ is not a binary digit.")
 
                 listnum.Items.Add(bet)
@@ -48,8 +47,7 @@ Public Class BTD
                 listmod.SelectedIndex = listmod.SelectedIndex + 1
 
                 '' Convert
-                Dim val As Integer = listmod.Text
-                cnt = cnt + val
+                cnt = cnt + listmod.Text
 
             Next
 
