@@ -29,14 +29,14 @@ Public Class BTD
             posi = num.Text.Length - 1
 
             '' this Code Use for add all number to list
-            Dim bet As Char '' Charecter
+            Dim digit As Char '' Charecter
             For i As Integer = 0 To posi
                 ' Reads digits from right to left so i matches each digit's power; "101" gives 1*1
                 ' + 0*2 + 1*4 = 5.
-                bet = num.Text(posi - i)
-                If bet <> "0" And bet <> "1" Then Throw New FormatException("""" & bet & """ is not a binary digit.")
+                digit = num.Text(posi - i)
+                If digit <> "0" And digit <> "1" Then Throw New FormatException("""" & digit & """ is not a binary digit.")
 
-                listnum.Items.Add(bet)
+                listnum.Items.Add(digit)
                 listnum.SelectedIndex = listnum.SelectedIndex + 1
 
                 '' Put Power to list

@@ -20,11 +20,11 @@ Public Class MAin
             listmod.Items.Clear()
             listnum.Items.Add(Val(num.Text))
             listnum.SelectedIndex = 0
-            Dim sont As String = listnum.SelectedItem / 2
+            Dim half As String = listnum.SelectedItem / 2
             ' Val reads only a point as a decimal separator, so turning the point into a comma
             ' truncates the half: 13 / 2 gives "6.5", then "6,5", which Val reads as 6.
-            Dim sont2 As String = Replace(sont, ".", ",")
-            list2.Items.Add(Val(sont2))
+            Dim halfWithComma As String = Replace(half, ".", ",")
+            list2.Items.Add(Val(halfWithComma))
             list2.SelectedIndex = 0
             listmod.Items.Add(listnum.SelectedItem Mod 2)
             listmod.SelectedIndex = 0
@@ -44,20 +44,20 @@ Public Class MAin
                 listnum.Enabled = True
                 list2.Enabled = True
                 listmod.Enabled = True
-                Dim a As Long = Math.Abs(Val(num.Text))
-                Dim c As Long
-                If a = 1 Or a = 0 Then
-                    rsl.Text = a
+                Dim number As Long = Math.Abs(Val(num.Text))
+                Dim quotient As Long
+                If number = 1 Or number = 0 Then
+                    rsl.Text = number
                 Else
                     ' Bits are prepended until the quotient is 1, then the leading 1 is added: 6
                     ' gives "0", then "10", then "110".
-                    Do Until c = 1
-                        Dim b As Long = a Mod 2
-                        c = (a - b) / 2
-                        a = c
-                        If b = 1 Then
+                    Do Until quotient = 1
+                        Dim bit As Long = number Mod 2
+                        quotient = (number - bit) / 2
+                        number = quotient
+                        If bit = 1 Then
                             rsl.Text = "1" & rsl.Text
-                        ElseIf b = 0 Then
+                        ElseIf bit = 0 Then
                             rsl.Text = "0" & rsl.Text
                         End If
                     Loop
@@ -72,9 +72,9 @@ Public Class MAin
             Try
                 listnum.Items.Add(list2.SelectedItem)
                 listnum.SelectedIndex = listnum.SelectedIndex + 1
-                Dim sont As String = listnum.SelectedItem / 2
-                Dim sont2 As String = Replace(sont, ".", ",")
-                list2.Items.Add(Val(sont2))
+                Dim half As String = listnum.SelectedItem / 2
+                Dim halfWithComma As String = Replace(half, ".", ",")
+                list2.Items.Add(Val(halfWithComma))
                 list2.SelectedIndex = list2.SelectedIndex + 1
                 listmod.Items.Add(listnum.SelectedItem Mod 2)
                 listmod.SelectedIndex = listmod.SelectedIndex + 1
